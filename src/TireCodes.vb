@@ -107,6 +107,9 @@ Public Class TireCodes
             comboboxSpeed.SelectedIndex = My.Settings.savedTireSpeed
             comboboxConditions.SelectedIndex = My.Settings.savedTireConditions
             textboxDOT.Text = My.Settings.savedTireDOT
+            EnableHelpBalloonsOptionMenuItem.Checked = My.Settings.savedTooltips
+            ToolTip1.Active = My.Settings.savedTooltips
+            Me.Location = My.Settings.savedWindowLocation
         Else
             'set comboboxes to default selections
             comboboxType.SelectedIndex = 0
@@ -498,7 +501,7 @@ Public Class TireCodes
 
 
         'Set the Document property to the PrintDocument for which the PrintPage Event has been handled. To display the dialog, either this property or the PrinterSettings property must be set
-        PrintDlg.Document = PrintDocument1
+        PrintDlg.Document = Doc
 
         'Call ShowDialog(). 
         Dim DialogResult As DialogResult
@@ -507,7 +510,7 @@ Public Class TireCodes
 
         'Process input if the user clicked OK.
         If DialogResult = Windows.Forms.DialogResult.OK Then
-            PrintDocument1.Print()
+            Doc.Print()
         End If
     End Sub
 
