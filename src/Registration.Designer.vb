@@ -49,6 +49,7 @@ Partial Class Registration
         Me.textboxSerial.ReadOnly = True
         Me.textboxSerial.Size = New System.Drawing.Size(210, 23)
         Me.textboxSerial.TabIndex = 1
+        Me.textboxSerial.TabStop = False
         '
         'labelName
         '
@@ -129,7 +130,7 @@ Partial Class Registration
         Me.MinimizeBox = False
         Me.Name = "Registration"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Register TireCodes"
         Me.ResumeLayout(False)
 

@@ -97,7 +97,7 @@ Partial Class TireCodesAbout
         Me.MinimizeBox = False
         Me.Name = "TireCodesAbout"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "About"
         Me.ResumeLayout(False)
 
