@@ -490,6 +490,10 @@ Public Class TireCodes
         Me.InfoPrint = New Bitmap(GroupBox1.Width, GroupBox1.Height, Imaging.PixelFormat.Format32bppArgb)
         'draw to control
         GroupBox1.DrawToBitmap(Me.InfoPrint, New Rectangle(0, 0, GroupBox1.Width, GroupBox1.Height))
+        'Mono draws a control without its children, so draw each child at its place too
+        For Each child As Control In GroupBox1.Controls
+            child.DrawToBitmap(Me.InfoPrint, child.Bounds)
+        Next
 
         'Wire up the PrintDocument object's PrintPage event. 
         AddHandler Doc.PrintPage, Sub(s As Object, args As Printing.PrintPageEventArgs)

@@ -42,6 +42,15 @@ Public Class PrintTests
                 Next
             Next
             Assert.InRange(marked, page.Width * page.Height \ 10, page.Width * page.Height)
+            ' The panel's yellow text boxes are on the page, not only its grey frame.
+            Dim yellow = 0
+            For x = 0 To page.Width - 1
+                For y = 0 To page.Height - 1
+                    Dim pixel = page.GetPixel(x, y)
+                    If pixel.R > 200 AndAlso pixel.G > 200 AndAlso pixel.B < 100 Then yellow += 1
+                Next
+            Next
+            Assert.True(yellow > 20, "yellow pixels on the page: " & yellow)
         End Using
     End Sub
 
