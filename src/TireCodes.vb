@@ -163,6 +163,7 @@ Public Class TireCodes
             MessageBox.Show("Connection timed out.  Please try again later." & Environment.NewLine _
                             & Environment.NewLine & "Error:  " & ex.Message, _
                             "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         Catch ex As Exception
             'Connection error occurred.  Note the message and exit.
             MessageBox.Show("Make sure that you have internet access." & Environment.NewLine _
@@ -467,6 +468,8 @@ Public Class TireCodes
                 Else
                     stringDOT = "Manufacturing date cannot be determined"
                 End If
+            Else
+                stringDOT = "Manufacturing date cannot be determined"
             End If
         Else
             stringDOT = "DOT code too short (length must be greater than 4)"
@@ -487,6 +490,7 @@ Public Class TireCodes
         Dim PrintDlg As New PrintDialog
         Dim PrintPreviewDialog As New PrintPreviewDialog
         'set the control to bitmap
+        If Me.InfoPrint IsNot Nothing Then Me.InfoPrint.Dispose()
         Me.InfoPrint = New Bitmap(GroupBox1.Width, GroupBox1.Height, Imaging.PixelFormat.Format32bppArgb)
         'draw to control
         GroupBox1.DrawToBitmap(Me.InfoPrint, New Rectangle(0, 0, GroupBox1.Width, GroupBox1.Height))
@@ -516,6 +520,9 @@ Public Class TireCodes
         If DialogResult = Windows.Forms.DialogResult.OK Then
             Doc.Print()
         End If
+        Doc.Dispose()
+        PrintDlg.Dispose()
+        PrintPreviewDialog.Dispose()
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -667,7 +674,7 @@ Public Class TireCodes
     Private Sub subLoadSpeed()
 
 
-        comboboxLoad.Items.Clear()
+        comboboxSpeed.Items.Clear()
         'Load list of Speed ratings
 
         stringarraySpeed(0) = " "
