@@ -27,10 +27,9 @@ Module TireCodesModule
     Public frmSplash As TireCodesSplash
 
     ''' <summary>
-    ''' Used as the Timer interval, which is in milliseconds, so 3000 keeps the splash up for 3
-    ''' seconds despite the name.
+    ''' Used as the Timer interval, in milliseconds: 3000 keeps the splash up for 3 seconds.
     ''' </summary>
-    Public int32SecondsToDisplaySplashScreen As Int32 = 3000
+    Public int32MillisecondsToDisplaySplashScreen As Int32 = 3000
 
 #End Region
 
@@ -163,13 +162,13 @@ Module TireCodesModule
 
     ''' <summary>
     ''' Shows the splash modally and returns only after the timer has closed it, so callers
-    ''' block for about int32SecondsToDisplaySplashScreen milliseconds.
+    ''' block for about int32MillisecondsToDisplaySplashScreen milliseconds.
     ''' </summary>
     Public Sub subShowSplash()
         splashTimer = New Timer()
         AddHandler splashTimer.Tick, AddressOf TimerTick
         System.Windows.Forms.Application.DoEvents()
-        splashTimer.Interval = int32SecondsToDisplaySplashScreen
+        splashTimer.Interval = int32MillisecondsToDisplaySplashScreen
         ' The timer must be running before ShowDialog, because ShowDialog does not return
         ' until the splash closes.
         splashTimer.Start()
