@@ -240,8 +240,8 @@ Public Class TireCodes
         Dim versionInfoDownloadDestination As String
 
         'Location where version-info and new version installation files will be downloaded to.
-        NewVersionDownloadDestination = System.IO.Path.GetTempPath().ToString()
-        versionInfoDownloadDestination = System.IO.Path.GetTempPath().ToString()
+        NewVersionDownloadDestination = System.IO.Path.GetTempPath()
+        versionInfoDownloadDestination = System.IO.Path.GetTempPath()
         Me.Refresh()
 
         Me.Cursor = Cursors.AppStarting
