@@ -375,10 +375,10 @@ Public Class TireCodes
         Select Case stringType
             Case "P"
                 textboxDispLoad.Text = stringarrayLoadP(int32LoadIndex)
-                labelDispLoad.Text = "Load range:"
+                labelDispLoad.Text = stringconstLoadP
             Case "LT"
                 textboxDispLoad.Text = stringarrayLoadLT(int32LoadIndex)
-                labelDispLoad.Text = "Ply rating:"
+                labelDispLoad.Text = stringconstLoadLT
         End Select
         textboxDispSpeed.Text = stringarraySpeed(int32SpeedIndex)
 
